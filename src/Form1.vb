@@ -81,7 +81,7 @@ Public Class Form1
             End If
             If CBool(apr.ReadLine) = True Then
                 baltext = "Clicca sull'icona per aprire la finestra di controllo"
-                minimize()
+                Me.BeginInvoke(New MethodInvoker(AddressOf minimize))
             End If
             startcommandvalue = CBool(apr.ReadLine)
             valntf = CBool(apr.ReadLine)
