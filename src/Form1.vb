@@ -168,19 +168,18 @@ Public Class Form1
         End If
     End Sub
     Private Sub connask_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles connask.Tick
-        If Client.Connected Then
-            If received = "OK" Then
-                received = ""
-            Else
-                TextBox1.Text = DateString & " " & TimeOfDay & "  Client disconnesso"
-                tmrgetdata.Stop()
-                Listener.Start()
-                tmrcontrolconnection.Start()
-                connask.Stop()
-                If Me.ShowInTaskbar = False And valntf = True Then
-                    baltext = "Client disconnesso"
-                    minimize()
-                End If
+        If Client.Connected And received = "OK" Then
+            received = ""
+        Else
+            TextBox1.Text = DateString & " " & TimeOfDay & "  Client disconnesso"
+            tmrgetdata.Stop()
+            Client.Close()
+            Listener.Start()
+            tmrcontrolconnection.Start()
+            connask.Stop()
+            If Me.ShowInTaskbar = False And valntf = True Then
+                baltext = "Client disconnesso"
+                minimize()
             End If
         End If
     End Sub
@@ -193,8 +192,8 @@ Public Class Form1
     Private Sub tmrgetdata_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrgetdata.Tick
         If Client.Connected AndAlso (Client.Available > 0 And NetStr.CanRead) Then
             Dim m As Byte() = New Byte(Client.ReceiveBufferSize) {}
-            NetStr.Read(m, 0, Client.ReceiveBufferSize)
-            data = System.Text.Encoding.ASCII.GetString(m)
+            Dim n As Integer = NetStr.Read(m, 0, Client.ReceiveBufferSize)
+            data = System.Text.Encoding.ASCII.GetString(m, 0, n)
             command = data
             commandrecognition()
         End If
@@ -239,6 +238,7 @@ Public Class Form1
         tmrcontrolconnection.Stop()
         tmrgetdata.Stop()
         connask.Stop()
+        If Client IsNot Nothing Then Client.Close()
         TextBox1.Text = DateString & " " & TimeOfDay & "  Server disattivato"
         AttivaToolStripMenuItem.Enabled = True
         ArrestaToolStripMenuItem.Enabled = False

@@ -56,6 +56,12 @@ Public Class ServerTests
             End Using
             Using client = Connect()
                 Assert.True(Until(Function() form.TextBox1.Text.EndsWith("Client connesso")))
+                client.LingerState = New LingerOption(True, 0)
+                Send(client, "dataload")
+            End Using
+            Assert.True(Until(Function() form.TextBox1.Text.EndsWith("Client disconnesso")))
+            Using client = Connect()
+                Assert.True(Until(Function() form.TextBox1.Text.EndsWith("Client connesso")))
             End Using
         Finally
             Quit(form)
