@@ -28,7 +28,7 @@ Partial Class Form1
         Me.ServerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AttivaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ArrestaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ConnettiSchedaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ProgrammaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ImpostazioniToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
         Me.EsciToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -72,7 +72,7 @@ Partial Class Form1
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ServerToolStripMenuItem, Me.ConnettiSchedaToolStripMenuItem, Me.RiattivaStartcommandToolStripMenuItem, Me.ToolStripMenuItem1})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ServerToolStripMenuItem, Me.ProgrammaToolStripMenuItem, Me.RiattivaStartcommandToolStripMenuItem, Me.ToolStripMenuItem1})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(341, 24)
@@ -99,12 +99,12 @@ Partial Class Form1
         Me.ArrestaToolStripMenuItem.Size = New System.Drawing.Size(119, 22)
         Me.ArrestaToolStripMenuItem.Text = "&Disattiva"
         '
-        'ConnettiSchedaToolStripMenuItem
+        'ProgrammaToolStripMenuItem
         '
-        Me.ConnettiSchedaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImpostazioniToolStripMenuItem, Me.ToolStripSeparator3, Me.EsciToolStripMenuItem})
-        Me.ConnettiSchedaToolStripMenuItem.Name = "ConnettiSchedaToolStripMenuItem"
-        Me.ConnettiSchedaToolStripMenuItem.Size = New System.Drawing.Size(82, 20)
-        Me.ConnettiSchedaToolStripMenuItem.Text = "&Programma"
+        Me.ProgrammaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImpostazioniToolStripMenuItem, Me.ToolStripSeparator3, Me.EsciToolStripMenuItem})
+        Me.ProgrammaToolStripMenuItem.Name = "ProgrammaToolStripMenuItem"
+        Me.ProgrammaToolStripMenuItem.Size = New System.Drawing.Size(82, 20)
+        Me.ProgrammaToolStripMenuItem.Text = "&Programma"
         '
         'ImpostazioniToolStripMenuItem
         '
@@ -411,7 +411,7 @@ Partial Class Form1
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents InforToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ConnettiSchedaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ProgrammaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents EsciToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label17 As System.Windows.Forms.Label
